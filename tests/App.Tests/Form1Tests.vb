@@ -14,14 +14,19 @@ Public Class Form1Tests
         Return f
     End Function
 
-    <Fact>
-    Public Sub CalculateFillsEveryRowAndTheSums()
-        Dim f = Shown()
+    ' Puts the row number into each of that row's four amount boxes.
+    Private Shared Sub FillAmounts(f As Form1)
         For i = 1 To 12
             For k = 1 To 4
                 Ctl(f, "ABCDEFGHIJKL"(i - 1) & k).Text = CStr(i)
             Next
         Next
+    End Sub
+
+    <Fact>
+    Public Sub CalculateFillsEveryRowAndTheSums()
+        Dim f = Shown()
+        FillAmounts(f)
         f.Divide.Text = "3"
         f.Button1.PerformClick()
         For i = 1 To 12
@@ -40,9 +45,7 @@ Public Class Form1Tests
         Dim f = Shown()
         f.Divide.Text = "3"
         Assert.Throws(Of InvalidCastException)(Sub() f.Button1.PerformClick())
-        For Each box As Control In f.Controls
-            If TypeOf box Is TextBox AndAlso box.Text = "" Then box.Text = "1"
-        Next
+        FillAmounts(f)
         f.Divide.Text = "0"
         Assert.Throws(Of DivideByZeroException)(Sub() f.Button1.PerformClick())
         f.Close()
