@@ -5,16 +5,27 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' All twelve rows run first, then the cross-row sums, then the pay lines. Later steps read
-    ''' back text written by earlier ones, so this order must stay. A blank or non-numeric box makes
-    ''' CInt throw, which leaves the boxes already written with new values and the rest stale.
+    ''' back text written by earlier ones, so this order must stay. A blank or non-numeric box, or a
+    ''' divisor that rounds to 0, would throw part way through, so those are turned away first with a
+    ''' message and every box keeps what it had.
     ''' </summary>
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
+        For Each box In {A1, A2, A3, A4, B1, B2, B3, B4, C1, C2, C3, C4, D1, D2, D3, D4, E1, E2, E3, E4, F1, F2, F3, F4,
+                         G1, G2, G3, G4, H1, H2, H3, H4, I1, I2, I3, I4, J1, J2, J3, J4, K1, K2, K3, K4, L1, L2, L3, L4, Divide}
+            If Not IsNumeric(box.Text) Then
+                MessageBox.Show("Fill every amount and Divide by with a number.")
+                Exit Sub
+            End If
+        Next
+        If CLng(Divide.Text) = 0 Then
+            MessageBox.Show("Divide by must not be 0.")
+            Exit Sub
+        End If
         ' CInt rounds decimal entries before adding, with halves going to the even number, so 2.5
         ' counts as 2.
         P1 = CInt(A1.Text) + CInt(A2.Text) + CInt(A3.Text) + CInt(A4.Text)
         Co1.Text = CInt(A1.Text) + CInt(A2.Text) + CInt(A3.Text) + CInt(A4.Text)
-        ' Integer division drops the remainder, so a total of 10 with divisor 3 gives 3. A divisor
-        ' of 0 throws.
+        ' Integer division drops the remainder, so a total of 10 with divisor 3 gives 3.
         Di1.Text = P1 \ Divide.Text
         P2 = CInt(B1.Text) + CInt(B2.Text) + CInt(B3.Text) + CInt(B4.Text)
         Co2.Text = CInt(B1.Text) + CInt(B2.Text) + CInt(B3.Text) + CInt(B4.Text)

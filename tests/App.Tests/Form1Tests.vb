@@ -40,14 +40,37 @@ Public Class Form1Tests
         f.Close()
     End Sub
 
+    ' Clicks Calculate and closes each message box that it shows; returns how many it showed.
+    Private Shared Function ClickCalculate(f As Form1) As Integer
+        Dim boxes = 0
+        Using closer As New Timer With {.Interval = 50}
+            AddHandler closer.Tick, Sub()
+                                        For Each w As Form In Application.OpenForms
+                                            If w IsNot f Then boxes += 1 : w.Close() : Exit For
+                                        Next
+                                    End Sub
+            closer.Start()
+            f.Button1.PerformClick()
+        End Using
+        Return boxes
+    End Function
+
     <Fact>
-    Public Sub CalculateThrowsOnABlankBoxOrAZeroDivisor()
+    Public Sub CalculateTurnsAwayABlankBoxOrAZeroDivisorAndKeepsTheResults()
         Dim f = Shown()
-        f.Divide.Text = "3"
-        Assert.Throws(Of InvalidCastException)(Sub() f.Button1.PerformClick())
         FillAmounts(f)
+        f.Divide.Text = "3"
+        f.Button1.PerformClick()
+        f.A1.Text = "5"
+        f.L4.Text = ""
+        Assert.Equal(1, ClickCalculate(f))
+        f.L4.Text = "12"
         f.Divide.Text = "0"
-        Assert.Throws(Of DivideByZeroException)(Sub() f.Button1.PerformClick())
+        Assert.Equal(1, ClickCalculate(f))
+        Assert.Equal("4", f.Co1.Text)
+        Assert.Equal("1", f.Di1.Text)
+        Assert.Equal("100", f.DiSUM.Text)
+        Assert.Equal("-96", f.Pay1.Text)
         f.Close()
     End Sub
 
