@@ -1,6 +1,10 @@
 Namespace Calculate
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class Form1
     Inherits System.Windows.Forms.Form
+
+    'Требуется переменная конструктора.
+    Private components As System.ComponentModel.IContainer
 
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Label10 As System.Windows.Forms.Label
@@ -87,6 +91,87 @@ Partial Class Form1
     Friend WithEvents K2 As System.Windows.Forms.TextBox
     Friend WithEvents K3 As System.Windows.Forms.TextBox
     Friend WithEvents K4 As System.Windows.Forms.TextBox
+    Friend WithEvents L1 As System.Windows.Forms.TextBox
+    Friend WithEvents L2 As System.Windows.Forms.TextBox
+    Friend WithEvents L3 As System.Windows.Forms.TextBox
+    Friend WithEvents L4 As System.Windows.Forms.TextBox
+    Friend WithEvents Co4 As System.Windows.Forms.TextBox
+    Friend WithEvents Co5 As System.Windows.Forms.TextBox
+    Friend WithEvents Co6 As System.Windows.Forms.TextBox
+    Friend WithEvents Co7 As System.Windows.Forms.TextBox
+    Friend WithEvents Co8 As System.Windows.Forms.TextBox
+    Friend WithEvents Co9 As System.Windows.Forms.TextBox
+    Friend WithEvents Co10 As System.Windows.Forms.TextBox
+    Friend WithEvents Co11 As System.Windows.Forms.TextBox
+    Friend WithEvents Co12 As System.Windows.Forms.TextBox
+    Friend WithEvents RC4 As System.Windows.Forms.TextBox
+    Friend WithEvents RC5 As System.Windows.Forms.TextBox
+    Friend WithEvents RC6 As System.Windows.Forms.TextBox
+    Friend WithEvents RC7 As System.Windows.Forms.TextBox
+    Friend WithEvents RC8 As System.Windows.Forms.TextBox
+    Friend WithEvents RC9 As System.Windows.Forms.TextBox
+    Friend WithEvents RC10 As System.Windows.Forms.TextBox
+    Friend WithEvents RC11 As System.Windows.Forms.TextBox
+    Friend WithEvents RC12 As System.Windows.Forms.TextBox
+    Friend WithEvents DiSUM As System.Windows.Forms.TextBox
+    Friend WithEvents LinkLabel1 As System.Windows.Forms.LinkLabel
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Divide As System.Windows.Forms.TextBox
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Pay12 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay11 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay10 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay9 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay8 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay7 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay6 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay5 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay4 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay3 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay2 As System.Windows.Forms.TextBox
+    Friend WithEvents Pay1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents Correct1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed1 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed10 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Killed12 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Correct10 As PictureBox
+    Friend WithEvents Correct11 As PictureBox
+    Friend WithEvents Correct12 As PictureBox
+    Friend WithEvents Facebook As PictureBox
+    Friend WithEvents Github As PictureBox
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.TextBox5 = New System.Windows.Forms.Label()

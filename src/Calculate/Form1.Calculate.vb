@@ -2,6 +2,12 @@ Namespace Calculate
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Twelve String fields declared on one line, so every name shares the As String type. None has
+    ''' an initializer, so each holds Nothing, not an empty string, until assigned. Code that reads
+    ''' one before assigning it must handle Nothing.
+    ''' </summary>
+    Private P1, P2, P3, P4, P5, P6, P7, P8, P9, P10, P11, P12 As String
 
     ''' <summary>
     ''' All twelve rows run first, then the cross-row sums, then the pay lines. Later steps read
