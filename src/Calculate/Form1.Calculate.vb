@@ -1,6 +1,5 @@
 Namespace Calculate
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Twelve String fields declared on one line, so every name shares the As String type. None has

@@ -1,6 +1,5 @@
 Namespace Calculate
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Public Sub New()
         InitializeComponent()

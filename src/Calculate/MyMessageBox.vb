@@ -1,5 +1,3 @@
-Imports System
-Imports System.IO
 Namespace Calculate
 
 
