@@ -80,11 +80,11 @@ Partial Public Class Form1
         RC10.Text = CInt(Di1.Text) + CInt(Di2.Text) + CInt(Di3.Text) + CInt(Di4.Text) + CInt(Di5.Text) + CInt(Di6.Text) + CInt(Di7.Text) + CInt(Di8.Text) + CInt(Di9.Text) + CInt(Di11.Text) + CInt(Di12.Text)
         RC11.Text = CInt(Di1.Text) + CInt(Di2.Text) + CInt(Di3.Text) + CInt(Di4.Text) + CInt(Di5.Text) + CInt(Di6.Text) + CInt(Di7.Text) + CInt(Di8.Text) + CInt(Di9.Text) + CInt(Di10.Text) + CInt(Di12.Text)
         RC12.Text = CInt(Di1.Text) + CInt(Di2.Text) + CInt(Di3.Text) + CInt(Di4.Text) + CInt(Di5.Text) + CInt(Di6.Text) + CInt(Di7.Text) + CInt(Di8.Text) + CInt(Di9.Text) + CInt(Di10.Text) + CInt(Di11.Text)
-        ' Each share was truncated, so this can be less than CountAVG divided by the divisor.
+        ' Each share was truncated, so this can be less than CoSUM divided by the divisor.
         ' Totals 10 and 11 with divisor 3 give 6, not 7.
         DiSUM.Text = CInt(Di1.Text) + CInt(Di2.Text) + CInt(Di3.Text) + CInt(Di4.Text) + CInt(Di5.Text) + CInt(Di6.Text) + CInt(Di7.Text) + CInt(Di8.Text) + CInt(Di9.Text) + CInt(Di10.Text) + CInt(Di11.Text) + CInt(Di12.Text)
         ' This sums the undivided row totals, not the shares.
-        CountAVG.Text = CInt(P1) + CInt(P2) + CInt(P3) + CInt(P4) + CInt(P5) + CInt(P6) + CInt(P7) + CInt(P8) + CInt(P9) + CInt(P10) + CInt(P11) + CInt(P12)
+        CoSUM.Text = CInt(P1) + CInt(P2) + CInt(P3) + CInt(P4) + CInt(P5) + CInt(P6) + CInt(P7) + CInt(P8) + CInt(P9) + CInt(P10) + CInt(P11) + CInt(P12)
 
         ' Di1 plus RC1 is DiSUM, so this is the row total minus all shares combined: 30 minus 25
         ' gives 5. It goes negative when the row total is below that sum.

@@ -30,7 +30,7 @@ Partial Class Form1
     Friend WithEvents A2 As System.Windows.Forms.TextBox
     Friend WithEvents A3 As System.Windows.Forms.TextBox
     Friend WithEvents A4 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox5 As System.Windows.Forms.Label
+    Friend WithEvents Title As System.Windows.Forms.Label
     Friend WithEvents Co1 As System.Windows.Forms.TextBox
     Friend WithEvents Di1 As System.Windows.Forms.TextBox
     Friend WithEvents RC1 As System.Windows.Forms.TextBox
@@ -52,7 +52,7 @@ Partial Class Form1
     Friend WithEvents B4 As System.Windows.Forms.TextBox
     Friend WithEvents RC2 As System.Windows.Forms.TextBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents CountAVG As System.Windows.Forms.TextBox
+    Friend WithEvents CoSUM As System.Windows.Forms.TextBox
     Friend WithEvents C1 As System.Windows.Forms.TextBox
     Friend WithEvents C2 As System.Windows.Forms.TextBox
     Friend WithEvents C3 As System.Windows.Forms.TextBox
@@ -174,7 +174,7 @@ Partial Class Form1
     Friend WithEvents Github As PictureBox
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.TextBox5 = New System.Windows.Forms.Label()
+        Me.Title = New System.Windows.Forms.Label()
         Me.Label25 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -333,7 +333,7 @@ Partial Class Form1
         Me.Label22 = New System.Windows.Forms.Label()
         Me.Divide = New System.Windows.Forms.TextBox()
         Me.Label21 = New System.Windows.Forms.Label()
-        Me.CountAVG = New System.Windows.Forms.TextBox()
+        Me.CoSUM = New System.Windows.Forms.TextBox()
         Me.DiSUM = New System.Windows.Forms.TextBox()
         Me.Button1 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
@@ -341,10 +341,10 @@ Partial Class Form1
         Me.Facebook = New System.Windows.Forms.PictureBox()
         Me.Github = New System.Windows.Forms.PictureBox()
         Me.SuspendLayout()
-        Me.TextBox5.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "savetextboxtext", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
-        Me.TextBox5.AutoSize = True
-        Me.TextBox5.Location = New System.Drawing.Point(12, 9)
-        Me.TextBox5.Text = Global.My.MySettings.Default.savetextboxtext
+        Me.Title.DataBindings.Add(New System.Windows.Forms.Binding("Text", Global.My.MySettings.Default, "savetextboxtext", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
+        Me.Title.AutoSize = True
+        Me.Title.Location = New System.Drawing.Point(12, 9)
+        Me.Title.Text = Global.My.MySettings.Default.savetextboxtext
         Me.Label25.AutoSize = True
         Me.Label25.Location = New System.Drawing.Point(12, 35)
         Me.Label25.Text = "No."
@@ -746,8 +746,8 @@ Partial Class Form1
         Me.Label21.AutoSize = True
         Me.Label21.Location = New System.Drawing.Point(325, 363)
         Me.Label21.Text = "Sums"
-        Me.CountAVG.Location = New System.Drawing.Point(370, 360)
-        Me.CountAVG.Size = New System.Drawing.Size(45, 20)
+        Me.CoSUM.Location = New System.Drawing.Point(370, 360)
+        Me.CoSUM.Size = New System.Drawing.Size(45, 20)
         Me.DiSUM.Location = New System.Drawing.Point(420, 360)
         Me.DiSUM.Size = New System.Drawing.Size(45, 20)
         Me.Button1.Location = New System.Drawing.Point(12, 392)
@@ -766,7 +766,7 @@ Partial Class Form1
         Me.Github.Location = New System.Drawing.Point(566, 392)
         Me.Github.Size = New System.Drawing.Size(24, 24)
         Me.ClientSize = New System.Drawing.Size(600, 430)
-        Me.Controls.Add(Me.TextBox5)
+        Me.Controls.Add(Me.Title)
         Me.Controls.Add(Me.Label25)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
@@ -925,7 +925,7 @@ Partial Class Form1
         Me.Controls.Add(Me.Label22)
         Me.Controls.Add(Me.Divide)
         Me.Controls.Add(Me.Label21)
-        Me.Controls.Add(Me.CountAVG)
+        Me.Controls.Add(Me.CoSUM)
         Me.Controls.Add(Me.DiSUM)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)

@@ -36,7 +36,7 @@ Public Class Form1Tests
             Assert.Equal(CStr(4 * i - 100), Ctl(f, "Pay" & i).Text)
         Next
         Assert.Equal("100", f.DiSUM.Text)
-        Assert.Equal("312", f.CountAVG.Text)
+        Assert.Equal("312", f.CoSUM.Text)
         f.Close()
     End Sub
 
