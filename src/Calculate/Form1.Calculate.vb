@@ -2,9 +2,7 @@ Namespace Calculate
 Partial Public Class Form1
 
     ''' <summary>
-    ''' Twelve String fields declared on one line, so every name shares the As String type. None has
-    ''' an initializer, so each holds Nothing, not an empty string, until assigned. Code that reads
-    ''' one before assigning it must handle Nothing.
+    ''' The row totals that Button1_Click works out, one field a row, kept as text.
     ''' </summary>
     Private P1, P2, P3, P4, P5, P6, P7, P8, P9, P10, P11, P12 As String
 

@@ -43,7 +43,7 @@ Partial Public Class Form1
         End If
     End Sub
     ''' <summary>
-    ''' There is no Label10, so boss 3 skips from Label9 to Label11.
+    ''' Label10 is the Others header, so boss 3 skips from Label9 to Label11.
     ''' </summary>
     Private Sub Correct3_Click(sender As Object, e As EventArgs) Handles Correct3.Click
         If Label11.Text = "03" Then
