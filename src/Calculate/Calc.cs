@@ -250,7 +250,7 @@ namespace Calculate
             return Convert.ToInt32(Binary, 2);
         }
 
-        public double PI = 3.14159265358979323846;
+        public double PI = Math.PI;
     }
     /// <summary>
     /// This class is not public, so code outside this assembly can only catch it as Exception.
